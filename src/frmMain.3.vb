@@ -1,0 +1,204 @@
+Imports System.Threading
+
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents clsCommunications As clsCommunications
+
+#Region " NumericUpDown Routines for Calibration "
+    Private Sub btnCal0Min_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCal0Min.Click, btnCal0Mid.Click, btnCal0Max.Click, _
+        btnCal1Min.Click, btnCal1Mid.Click, btnCal1Max.Click, btnCal2Min.Click, btnCal2Mid.Click, btnCal2Max.Click, btnCal3Min.Click, btnCal3Mid.Click, btnCal3Max.Click, _
+        btnCal4Min.Click, btnCal4Mid.Click, btnCal4Max.Click
+
+        Dim MinMidMaxflag As Integer = 0
+        ' Default keeps the variable non-Nothing. An unmatched name leaves the flag at 0, so the
+        ' current value is sent unchanged.
+        Dim NumericUpDown1 As NumericUpDown = Me.NumericUpDown202
+
+        ' Dispatch is by button Name, so renaming a button in the designer drops it to the
+        ' defaults below.
+        Select Case CType(sender, System.Windows.Forms.Button).Name
+            Case Is = "btnCal0Min"
+                NumericUpDown1 = Me.NumericUpDown202
+                MinMidMaxflag = 1
+            Case Is = "btnCal0Mid"
+                NumericUpDown1 = Me.NumericUpDown202
+                MinMidMaxflag = 2
+            Case Is = "btnCal0Max"
+                NumericUpDown1 = Me.NumericUpDown202
+                MinMidMaxflag = 3
+            Case Is = "btnCal1Min"
+                NumericUpDown1 = Me.NumericUpDown212
+                MinMidMaxflag = 1
+            Case Is = "btnCal1Mid"
+                NumericUpDown1 = Me.NumericUpDown212
+                MinMidMaxflag = 2
+            Case Is = "btnCal1Max"
+                NumericUpDown1 = Me.NumericUpDown212
+                MinMidMaxflag = 3
+
+            Case Is = "btnCal2Min"
+                NumericUpDown1 = Me.NumericUpDown222
+                MinMidMaxflag = 1
+            Case Is = "btnCal2Mid"
+                NumericUpDown1 = Me.NumericUpDown222
+                MinMidMaxflag = 2
+            Case Is = "btnCal2Max"
+                NumericUpDown1 = Me.NumericUpDown222
+                MinMidMaxflag = 3
+            Case Is = "btnCal3Min"
+                NumericUpDown1 = Me.NumericUpDown232
+                MinMidMaxflag = 1
+            Case Is = "btnCal3Mid"
+                NumericUpDown1 = Me.NumericUpDown232
+                MinMidMaxflag = 2
+            Case Is = "btnCal3Max"
+                NumericUpDown1 = Me.NumericUpDown232
+                MinMidMaxflag = 3
+
+            Case Is = "btnCal4Min"
+                NumericUpDown1 = Me.NumericUpDown242
+                MinMidMaxflag = 1
+            Case Is = "btnCal4Mid"
+                NumericUpDown1 = Me.NumericUpDown242
+                MinMidMaxflag = 2
+            Case Is = "btnCal4Max"
+                NumericUpDown1 = Me.NumericUpDown242
+                MinMidMaxflag = 3
+        End Select
+
+        Select Case MinMidMaxflag
+            Case 1
+                NumericUpDown1.Value = NumericUpDown1.Minimum
+            Case 2
+                ' Midpoint of the control's range, kept as a Decimal so odd spans are not
+                ' truncated. For example, Minimum 0 and Maximum 255 give 127.5, and Minimum 0 and
+                ' Maximum 10 give 5. The result always lies within the range, so the Value setter
+                ' accepts it.
+                NumericUpDown1.Value = CType(NumericUpDown1.Minimum + (NumericUpDown1.Maximum - NumericUpDown1.Minimum) / 2, Decimal)
+            Case 3
+                NumericUpDown1.Value = NumericUpDown1.Maximum
+        End Select
+
+        SendCalData(NumericUpDown1)
+
+        Me.txtTest.Text = Me.txtTest.Text + vbCrLf + "Send " + CStr(NumericUpDown1.Value)
+        ' White background and a cleared flag mark the value as sent.
+        NumericUpDown1.BackColor = System.Drawing.Color.White      ' Make the background white.
+        NumericValChanged = False
+    End Sub
+    Private Sub SendCalData(ByVal UpDown As NumericUpDown)
+        ' Internally the system for all control uses a look-up table to translate the text-numbers for controls into binary-hex numbers.
+        ' However, the LANTAVO Flash directly uses the values that it is sent.  This means you cannot zero pad your outputvoltage and
+        '   cannot make use of the lookuptable.  So the proper values are stored and the send argument is formatted here
+        '   where the gui is still active and has control of formats.
+        Dim feedback As String = ""
+        Dim datatype As String = ""
+        Dim V0num As Integer
+
+        Dim sParam As String = ""
+        ' On success the buttons stay disabled here. They are re-enabled here only when no
+        ' matching record was found.
+        DisableButtons()
+
+        ' The first record whose control has the same Name wins, so control names must be unique
+        ' among numeric records.
+        For V0num = 0 To Me.ConfigRecords.GetUpperBound(0)
+            If (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericPot) _
+                Or (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericLog) Then
+                Dim TagUpDown As NumericUpDown = CType(Me.ConfigRecords(V0num).ObjectCtrl, NumericUpDown)
+                If (TagUpDown.Name = UpDown.Name) Then
+
+                    Dim junk As Byte
+                    junk = CType(Me.ConfigRecords(V0num).Parameter, Byte)
+
+                    ' The parameter is zero padded to four digits, so Parameter 7 becomes "0007".
+                    ' The payload is that, then the data type, then the control's displayed text.
+                    sParam = Format(Me.ConfigRecords(V0num).Parameter, "0000")
+                    datatype = Me.ConfigRecords(V0num).DataType
+                    ' The text shown in the control is what gets sent, not Value. The device uses
+                    ' it exactly as formatted.
+                    feedback = TagUpDown.Text
+                    GoTo SecondStep
+                End If
+            End If
+        Next
+' If no record matches, V0num ends one past the upper bound but feedback stays empty.
+' ConfigRecords(V0num) is then never read.
+SecondStep:
+
+        If feedback <> "" Then
+            ' Log and pot controls are queued under different message codes. Any other style
+            ' queues nothing but still starts transmission.
+            Select Case (Me.ConfigRecords(V0num).ObjectStyle)
+
+                Case sConfigRecord.ObjectStyleValues.NumericLog
+                    clsCommunications.AddQ(76, sParam + datatype + feedback)
+                Case sConfigRecord.ObjectStyleValues.NumericPot
+                    clsCommunications.AddQ(84, sParam + datatype + feedback)
+            End Select
+
+            clsCommunications.StartTransmission()
+        Else
+            MsgBox("Error with Numeric Control!  Please enter valid data and try again.", MsgBoxStyle.Exclamation)
+            EnableButtons()
+        End If
+
+    End Sub
+#End Region
+
+
+#Region " Manage Error Log "
+
+    Private Sub btnClearErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearErrors.Click
+        ' The log is cleared before the tab is hidden.
+        Me.txtErrorLog.Text = ""
+        ' Call the tab control and tell it to hide!
+        Me.Mytabs.hide(clsMyTabs.TabNames.TabErrors)
+    End Sub
+
+    Private Sub ErrorLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorLogToolStripMenuItem.Click
+        ' Call the tab control and tell it to show.
+        Me.Mytabs.show(clsMyTabs.TabNames.TabErrors)
+        Me.Mytabs.SelectTab(clsMyTabs.TabNames.TabErrors)
+    End Sub
+#End Region
+
+#Region " Utilities "
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim PreviousComPort As String
+        PreviousComPort = My.Settings.ComPort()
+        ' One-shot: the timer turns itself off so the port list is filled once per start.
+        Me.Timer2.Enabled = False
+        Me.cboComPort.Items.Clear()
+        Try
+            Me.cboComPort.Items.AddRange(Me.clsCommunications.GetComPortList)
+        Catch ex As Exception
+            ' If listing the ports fails, the combo box stays empty and the saved port is not
+            ' applied.
+            Exit Sub
+        End Try
+
+        If Me.cboComPort.Items.Contains(PreviousComPort) Then Me.cboComPort.Text = PreviousComPort
+        ' The saved port is assigned even when it is not in the current list.
+        Me.clsCommunications.ComPort = PreviousComPort
+        Me.clsCommunications.CommunicationsModeProperty = clsCommunications.CommunicationsMode.ControlCharacter
+    End Sub
+
+#End Region
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class

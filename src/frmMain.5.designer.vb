@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblSetup9 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup5 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup6 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup7 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup8 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup3 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup4 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup2 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup1 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup15 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup16 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup17 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup18 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup19 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup20 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup21 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup22 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup23 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup24 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup25 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup26 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup27 As System.Windows.Forms.Label
+    Friend WithEvents lblSetup28 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ComboBox24 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox23 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox22 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox21 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox15 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox27 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox26 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox25 As System.Windows.Forms.ComboBox
+    Friend WithEvents SerialPortToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabComSetup As System.Windows.Forms.TabPage
+    Friend WithEvents cboBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBaud As System.Windows.Forms.Label
+    Friend WithEvents cboComPort As System.Windows.Forms.ComboBox
+    Friend WithEvents lblComPort As System.Windows.Forms.Label
+    Friend WithEvents lblComSetupPage As System.Windows.Forms.Label
+    Friend WithEvents btnComSetupExit As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TabStartup As System.Windows.Forms.TabPage
+    Friend WithEvents TabErrors As System.Windows.Forms.TabPage
+    Friend WithEvents TabConfig As System.Windows.Forms.TabPage
+    Friend WithEvents TabSetup3 As System.Windows.Forms.TabPage
+End Class
