@@ -104,7 +104,11 @@ Public Class clsCommunications
         CommunicationsModeProperty = CommunicationsMode.ControlCharacter
         pTerminationChar = 13
         ' Replies are collected by polling BytesToRead on the timer.
-        serialPort.ReceivedBytesThreshold = 1000
+        Try
+            serialPort.ReceivedBytesThreshold = 1000
+        Catch ex As NotImplementedException
+            ' Mono has no ReceivedBytesThreshold and raises no DataReceived events anyway.
+        End Try
         ' Puts State at Idle before any Send, because Send refuses to start unless the transaction
         ' is Idle.
         ResetTransaction()
@@ -484,6 +488,22 @@ Public Class clsCommunications
         ReDim Me.CurrentTransaction.Request(0)
         Me.CurrentTransaction.State = CommState.Idle
     End Sub
+
+    ''' <summary>
+    ''' True when the two bytes at the end of the first Length bytes hold the Modbus CRC-16 (low
+    ''' byte first) of the bytes before them, counted from Start.
+    ''' </summary>
+    Public Function CheckArrayForCRC(ByVal Data() As Byte, ByVal Length As Integer, ByVal Start As Integer) As Boolean
+        If Length - Start < 2 Then Return False
+        Dim crc As Integer = &HFFFF
+        For i As Integer = Start To Length - 3
+            crc = crc Xor Data(i)
+            For bit As Integer = 1 To 8
+                If (crc And 1) = 1 Then crc = (crc >> 1) Xor &HA001 Else crc = crc >> 1
+            Next
+        Next
+        Return Data(Length - 2) = (crc And &HFF) And Data(Length - 1) = (crc >> 8)
+    End Function
 
     '"Messaging"
     Public Delegate Sub delegateDataRX(ByVal RxMessageType As CommMessage, ByVal RxMessage() As Byte)

@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents clsCommunications As clsCommunications
+    Public WithEvents clsCommunications As New clsCommunications
 
 #Region " NumericUpDown Routines for Calibration "
     Private Sub btnCal0Min_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCal0Min.Click, btnCal0Mid.Click, btnCal0Max.Click, _
@@ -167,7 +167,7 @@ SecondStep:
 
 #Region " Utilities "
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim PreviousComPort As String
         PreviousComPort = My.Settings.ComPort()
         ' One-shot: the timer turns itself off so the port list is filled once per start.
@@ -185,6 +185,46 @@ SecondStep:
         ' The saved port is assigned even when it is not in the current list.
         Me.clsCommunications.ComPort = PreviousComPort
         Me.clsCommunications.CommunicationsModeProperty = clsCommunications.CommunicationsMode.ControlCharacter
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Mytabs = New clsMyTabs
+        Mytabs.TabControl = TabControl1
+        MyCalibrationTabs = New clsMyCalibrationTabs
+        MyCalibrationTabs.TabControl = TabControl2
+        ' Mono leaves the first page hidden after clsTabs removes and reinserts it.
+        TabStartup.Show()
+        Timer2.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The bytes as text, one character a byte.
+    ''' </summary>
+    Public Function ByteToAscii(ByVal bytes() As Byte) As String
+        Dim text As New System.Text.StringBuilder
+        For Each b As Byte In bytes
+            text.Append(ChrW(b))
+        Next
+        Return text.ToString
+    End Function
+
+    Private Sub DisableButtons()
+        SetTransferButtons(False)
+    End Sub
+
+    Private Sub EnableButtons()
+        SetTransferButtons(True)
+    End Sub
+
+    ''' <summary>
+    ''' Enables or disables every button that starts a transfer.
+    ''' </summary>
+    Private Sub SetTransferButtons(ByVal Enabled As Boolean)
+        For Each TransferButton As Button In New Button() {btnRead, btnDownloadSingle, btnDownloadAll, btnFindDevice, btn1, btn2, btn3, btn4, btn5, _
+            btnCal0Min, btnCal0Mid, btnCal0Max, btnCal1Min, btnCal1Mid, btnCal1Max, btnCal2Min, btnCal2Mid, btnCal2Max, _
+            btnCal3Min, btnCal3Mid, btnCal3Max, btnCal4Min, btnCal4Mid, btnCal4Max}
+            TransferButton.Enabled = Enabled
+        Next
     End Sub
 
 #End Region
