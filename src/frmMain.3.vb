@@ -149,6 +149,123 @@ SecondStep:
 #End Region
 
 
+#Region " Configuration File "
+
+    ''' <summary>
+    ''' The folder that holds the program and the configuration file that ships with it.
+    ''' </summary>
+    Private ReadOnly Property ProgramFolder() As String
+        Get
+            Return IO.Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Reads an application configuration file into ConfigRecords, ConfigText, ConfigMonitors and
+    ''' ConfigButtons, lays the form out from them and fills the Config tab. Each bad line goes to
+    ''' the error log as "Line N: the line", sets NewErrorFlag and shows the Errors tab; the good
+    ''' records still load.
+    ''' </summary>
+    Friend Sub LoadConfigurationFile(ByVal FileName As String)
+        Dim Records As New List(Of sConfigRecord)
+        Dim Texts As New List(Of sConfigText)
+        Dim Monitors As New List(Of sConfigMonitors)
+        Dim Buttons As New List(Of sConfigButtons)
+        Dim Lines() As String = IO.File.ReadAllLines(FileName)
+        Dim Culture As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        NewErrorFlag = False
+        For LineNumber As Integer = 1 To Lines.Length
+            Dim Line As String = Lines(LineNumber - 1)
+            If Line.Trim = "" OrElse Line.StartsWith("'") Then Continue For
+            Dim Fields() As String = Line.Split(","c)
+            Dim Index As Integer
+            Dim Good As Boolean = False
+            If (Fields(0) = "Version" Or Fields(0) = "Note") And Fields.Length > 1 Then
+                Texts.Add(New sConfigText With {.Name = Fields(0), .Text = Line.Substring(Fields(0).Length + 1)})
+                Good = True
+            ElseIf Not Integer.TryParse(Fields(0), Index) Then
+            ElseIf (Index >= 1 And Index <= 98 Or Index >= 200 And Index <= 249) And (Fields.Length = 8 Or Fields.Length = 9) Then
+                Dim Record As New sConfigRecord With {.ConfigIndex = Index, .LabelName = Fields(2), .DataType = Fields(4), .ListItems = New String() {}}
+                Good = Integer.TryParse(Fields(1), Record.Parameter) And Integer.TryParse(Fields(3), Record.ObjectStyle) _
+                    And Single.TryParse(Fields(5), Globalization.NumberStyles.Float, Culture, Record.MinLimit) _
+                    And Single.TryParse(Fields(6), Globalization.NumberStyles.Float, Culture, Record.MaxLimit) _
+                    And Integer.TryParse(Fields(7), Record.MaxLengthText)
+                If Fields.Length = 9 Then Record.ListItems = Fields(8).Split("|"c)
+                If Good Then Records.Add(Record)
+            ElseIf Index >= 101 And Index <= 127 And Fields.Length = 3 Then
+                Dim Monitor As New sConfigMonitors With {.ConfigIndex = Index, .LabelName = Fields(2)}
+                Good = Integer.TryParse(Fields(1), Monitor.Parameter)
+                If Good Then Monitors.Add(Monitor)
+            ElseIf Index >= 151 And Index <= 155 And Fields.Length = 3 Then
+                Buttons.Add(New sConfigButtons With {.ConfigIndex = Index, .ButtonName = Fields(1), .Data = Fields(2)})
+                Good = True
+            End If
+            If Not Good Then
+                txtErrorLog.AppendText("Line " & LineNumber & ": " & Line & vbCrLf)
+                NewErrorFlag = True
+            End If
+        Next
+
+        ' A list loaded before would otherwise keep its old items beside the new ones.
+        If ConfigRecords IsNot Nothing Then
+            For Each Record As sConfigRecord In ConfigRecords
+                If TypeOf Record.ObjectCtrl Is ComboBox Then CType(Record.ObjectCtrl, ComboBox).Items.Clear()
+            Next
+        End If
+        ConfigRecords = Records.ToArray()
+        ConfigText = Texts.ToArray()
+        ConfigMonitors = Monitors.ToArray()
+        ConfigButtons = Buttons.ToArray()
+        ConfigureComboBoxes()
+        ConfigureMonitors()
+        ConfigureButtons()
+
+        Dim Notes As New List(Of String)
+        For Each Item As sConfigText In ConfigText
+            If Item.Name = "Version" Then lblPCconfigVersion.Text = Item.Text Else Notes.Add(Item.Text)
+        Next
+        TextBox2.Lines = Notes.ToArray()
+        lblPCconfigVersionLoaded.Text = IO.Path.GetFileName(FileName)
+        lblPCsoftwareVersion.Text = GetType(frmMain).Assembly.GetName().Version.ToString()
+        If NewErrorFlag Then
+            Mytabs.show(clsMyTabs.TabNames.TabErrors)
+            Mytabs.SelectTab(clsMyTabs.TabNames.TabErrors)
+        Else
+            Mytabs.SelectTab(clsMyTabs.TabNames.TabSetup1)
+        End If
+    End Sub
+
+    Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, mnuOpenConfiguration.Click
+        Dim Dialog As New OpenFileDialog With {.Filter = "Configuration Files (*.cfg)|*.cfg", .InitialDirectory = ProgramFolder}
+        If Dialog.ShowDialog() = DialogResult.OK Then LoadConfigurationFile(Dialog.FileName)
+    End Sub
+
+#End Region
+
+#Region " Tabs and Exit "
+
+    Private Sub btnComSetupExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComSetupExit.Click
+        Mytabs.hide(clsMyTabs.TabNames.TabComSetup)
+    End Sub
+
+    Private Sub btnConfigExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfigExit.Click
+        Mytabs.hide(clsMyTabs.TabNames.TabConfig)
+    End Sub
+
+    Private Sub btnExitErrorTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitErrorTab.Click
+        Mytabs.hide(clsMyTabs.TabNames.TabErrors)
+    End Sub
+
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        Timer2_Tick(sender, e)
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, mnuExit.Click
+        Me.Close()
+    End Sub
+
+#End Region
+
 #Region " Manage Error Log "
 
     Private Sub btnClearErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearErrors.Click

@@ -3,8 +3,8 @@ Public Class StartTests
     Public Sub StartShowsStartupAndComSetupWithTheMachinesPorts()
         Ui.Run(
             Sub()
-                Dim form = VelviRix.My.MyProject.Forms.frmMain
-                Assert.Equal(New String() {"TabStartup", "TabComSetup"}, form.TabControl1.TabPages.Cast(Of TabPage).Select(Function(page) page.Name).ToArray())
+                Dim form = Ui.Main
+                Assert.Equal(New String() {"TabStartup", "TabComSetup"}, Ui.TabsAtStart)
                 Assert.True(Ui.WaitFor(Function() form.cboComPort.Items.Count > 0))
                 Assert.Equal(IO.Ports.SerialPort.GetPortNames(), form.cboComPort.Items.Cast(Of String).ToArray())
             End Sub)

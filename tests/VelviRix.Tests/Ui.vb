@@ -11,12 +11,30 @@ Friend Module Ui
     Private MainForm As VelviRix.frmMain
     Private ReadOnly Shown As New ManualResetEvent(False)
 
+    ''' <summary>
+    ''' The pages of TabControl1 when the main form was first shown, before any test ran.
+    ''' </summary>
+    Friend TabsAtStart() As String
+
+    ''' <summary>
+    ''' The program's frmMain default instance, shown as the main form.
+    ''' </summary>
+    ReadOnly Property Main As VelviRix.frmMain
+        Get
+            Return MainForm
+        End Get
+    End Property
+
     Sub Run(ByVal action As Action)
         If MainForm Is Nothing Then
             Dim uiThread As New Thread(
                 Sub()
                     MainForm = VelviRix.My.MyProject.Forms.frmMain
-                    AddHandler MainForm.Shown, Sub() Shown.Set()
+                    AddHandler MainForm.Shown,
+                        Sub()
+                            TabsAtStart = MainForm.TabControl1.TabPages.Cast(Of TabPage).Select(Function(page) page.Name).ToArray()
+                            Shown.Set()
+                        End Sub
                     Application.Run(MainForm)
                 End Sub)
             uiThread.SetApartmentState(ApartmentState.STA)
@@ -47,4 +65,11 @@ Friend Module Ui
         End While
         Return condition()
     End Function
+
+    ''' <summary>
+    ''' Raises a control's event through its protected On... method, as Windows Forms does.
+    ''' </summary>
+    Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
+    End Sub
 End Module

@@ -1,0 +1,76 @@
+Imports System.Drawing
+
+Public Class ConfigurationTests
+    Friend Shared ReadOnly ShippedFile As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(VelviRix.frmMain).Assembly.Location), "3D100.cfg")
+
+    Private Shared Function Names(ByVal tabs As TabControl) As String()
+        Return tabs.TabPages.Cast(Of TabPage).Select(Function(page) page.Name).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ShippedFileLaysOutSetupMonitorButtonsAndConfigTab()
+        Ui.Run(
+            Sub()
+                Dim form = Ui.Main
+                form.LoadConfigurationFile(ShippedFile)
+                Assert.Same(form.TabSetup1, form.TabControl1.SelectedTab)
+                Assert.Equal(New String() {"Device Address", "Gain", "Tag Name", "Output Mode"}, {form.lblSetup1.Text, form.lblSetup2.Text, form.lblSetup3.Text, form.lblSetup4.Text})
+                Assert.True(form.ComboBox1.Visible And form.ComboBox4.Visible)
+                Assert.Equal(ComboBoxStyle.Simple, form.ComboBox1.DropDownStyle)
+                Assert.Equal(ComboBoxStyle.DropDownList, form.ComboBox4.DropDownStyle)
+                Assert.Equal(New String() {"Off", "Low", "High"}, form.ComboBox4.Items.Cast(Of String).ToArray())
+                Assert.Contains("TabMonitor1", Names(form.TabControl1))
+                Assert.Equal("Gain", form.LabelMonitor2.Text)
+                Assert.Equal("Reset", form.btn1.Text)
+                Assert.Equal("3D100", form.lblPCconfigVersion.Text)
+                Assert.Equal("3D100.cfg", form.lblPCconfigVersionLoaded.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BadLineIsLoggedAndTheGoodRecordsStillLoad()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"Version,Broken", "1,1,Speed,0,I,0,100,3", "1,Speed without the rest", "2,2,Ratio,0,F,0,x,3", "152,Stop,STOP"})
+        Ui.Run(
+            Sub()
+                Dim form = Ui.Main
+                form.txtErrorLog.Clear()
+                form.LoadConfigurationFile(file)
+                Assert.Equal(New String() {"Line 3: 1,Speed without the rest", "Line 4: 2,2,Ratio,0,F,0,x,3"}, form.txtErrorLog.Text.Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
+                Assert.Same(form.TabErrors, form.TabControl1.SelectedTab)
+                Assert.Equal("Speed", form.lblSetup1.Text)
+                Assert.Equal("Stop", form.btn2.Text)
+            End Sub)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub RangeCheckMarksAnOutOfRangeEntryAndTheKeyFilterRefusesALetter()
+        Ui.Run(
+            Sub()
+                Dim form = Ui.Main
+                form.LoadConfigurationFile(ShippedFile)
+                form.ComboBox1.Text = "300"
+                Ui.Raise(form.ComboBox1, "OnLostFocus", EventArgs.Empty)
+                Assert.Equal(Color.Red, form.ComboBox1.BackColor)
+                Assert.Equal("Number must be between 1 and 247", form.ErrorProvider1.GetError(form.ComboBox1))
+                Dim letter As New KeyPressEventArgs("a"c)
+                Ui.Raise(form.ComboBox1, "OnKeyPress", letter)
+                Assert.True(letter.Handled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitButtonHidesItsTabAndTheViewMenuShowsItAgain()
+        Ui.Run(
+            Sub()
+                Dim form = Ui.Main
+                form.ConfigInformationToolStripMenuItem.PerformClick()
+                Assert.Same(form.TabConfig, form.TabControl1.SelectedTab)
+                form.btnConfigExit.PerformClick()
+                Assert.DoesNotContain("TabConfig", Names(form.TabControl1))
+                form.ConfigInformationToolStripMenuItem.PerformClick()
+                Assert.Contains("TabConfig", Names(form.TabControl1))
+            End Sub)
+    End Sub
+End Class
