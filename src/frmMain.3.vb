@@ -242,6 +242,152 @@ SecondStep:
 
 #End Region
 
+#Region " Device Communications "
+
+    ''' <summary>
+    ''' Acts on each outcome that clsCommunications reports: logs frames in Com Debug, puts the
+    ''' device's replies into the form, and ends or clears the queue.
+    ''' </summary>
+    Private Sub clsCommunications_ComMessage(ByVal MessageType As clsCommunications.CommMessage, ByVal RxMessage() As Byte, ByVal TxMessage() As Byte) Handles clsCommunications.ComMessage
+        Dim ComDebug As frmComDebug = Application.OpenForms.OfType(Of frmComDebug)().FirstOrDefault()
+        Dim Request As String = ByteToAscii(TxMessage)
+        Dim Reply As String = ByteToAscii(RxMessage).TrimEnd(ChrW(13))
+        Select Case MessageType
+            Case clsCommunications.CommMessage.GoodWrite, clsCommunications.CommMessage.GoodRead
+                If ComDebug IsNot Nothing Then
+                    Dim Frame() As Byte = If(MessageType = clsCommunications.CommMessage.GoodWrite, TxMessage, RxMessage)
+                    ComDebug.rtxtAscii.AppendText(ByteToAscii(Frame).TrimEnd(ChrW(13)) & vbCrLf)
+                    ComDebug.rtxtHex.AppendText(BitConverter.ToString(Frame).Replace("-", " ") & vbCrLf)
+                    If MessageType = clsCommunications.CommMessage.GoodRead And ComDebug.TabControl1.SelectedTab Is ComDebug.Test Then ComDebug.rtxtTest.AppendText(Reply & vbCrLf)
+                End If
+                If MessageType = clsCommunications.CommMessage.GoodWrite Then Exit Select
+                Dim Parameter As Integer = CInt(Val(Mid(Request, 3, 4)))
+                Select Case Mid(Request, 2, 1)
+                    Case "V"
+                        Dim Fields() As String = Reply.Split(","c)
+                        lblDeviceSoftwareVersion.Text = Fields(0)
+                        lblDeviceConfigVersion.Text = Fields(1)
+                        lblDeviceID.Text = Fields(2)
+                        Dim FileName As String = IO.Path.Combine(ProgramFolder, Fields(1) & ".cfg")
+                        If IO.File.Exists(FileName) Then
+                            LoadConfigurationFile(FileName)
+                        Else
+                            txtErrorLog.AppendText("Configuration file " & FileName & " not found." & vbCrLf)
+                            Mytabs.show(clsMyTabs.TabNames.TabErrors)
+                        End If
+                    Case "R"
+                        For Each Record As sConfigRecord In If(ConfigRecords, New sConfigRecord() {})
+                            If Record.Parameter <> Parameter Or Record.ObjectCtrl Is Nothing Then Continue For
+                            If TypeOf Record.ObjectCtrl Is NumericUpDown Then
+                                Dim UpDown As NumericUpDown = CType(Record.ObjectCtrl, NumericUpDown)
+                                If IsNumeric(Reply) AndAlso CDec(Reply) >= UpDown.Minimum AndAlso CDec(Reply) <= UpDown.Maximum Then UpDown.Value = CDec(Reply)
+                            Else
+                                Record.ObjectCtrl.Text = Reply
+                            End If
+                        Next
+                    Case "M"
+                        For Each Monitor As sConfigMonitors In If(ConfigMonitors, New sConfigMonitors() {})
+                            If Monitor.Parameter = Parameter Then Monitor.LabelCtrl.Text = Reply
+                        Next
+                End Select
+            Case clsCommunications.CommMessage.GoodReadLANTAVO
+                If ComDebug IsNot Nothing Then ComDebug.rtxtRadio.AppendText(ByteToAscii(RxMessage))
+            Case clsCommunications.CommMessage.FinishedQueue
+                FinishTransfer()
+            Case clsCommunications.CommMessage.ErrorPort
+                txtErrorLog.AppendText("Could not open com port " & clsCommunications.serialPort.PortName & "." & vbCrLf)
+                Mytabs.show(clsMyTabs.TabNames.TabErrors)
+                Mytabs.SelectTab(clsMyTabs.TabNames.TabErrors)
+                clsCommunications.ClearQueue()
+                FinishTransfer()
+            Case clsCommunications.CommMessage.ErrorTimeout, clsCommunications.CommMessage.ErrorCRC, clsCommunications.CommMessage.ErrorWrite
+                txtErrorLog.AppendText("Communications error: " & MessageType.ToString() & vbCrLf)
+            Case clsCommunications.CommMessage.ErrorHaltedCom
+                clsCommunications.ClearQueue()
+                tmrPolling.Stop()
+                FinishTransfer()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Starts sending what has been queued, with the transfer buttons disabled and the progress
+    ''' bar counting the queue down.
+    ''' </summary>
+    Private Sub StartTransfer()
+        DisableButtons()
+        ProgressBar1.Maximum = clsCommunications.QueueContents
+        ProgressBar1.Value = 0
+        ProgressBar1.Visible = True
+        Timer1.Start()
+        clsCommunications.StartTransmission()
+    End Sub
+
+    Private Sub FinishTransfer()
+        EnableButtons()
+        Timer1.Stop()
+        ProgressBar1.Visible = False
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ProgressBar1.Value = Math.Max(0, ProgressBar1.Maximum - clsCommunications.QueueContents)
+    End Sub
+
+    Private Sub btnFindDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindDevice.Click
+        clsCommunications.AddQ(clsCommand.Version)
+        StartTransfer()
+    End Sub
+
+    Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
+        Try
+            For Each Record As sConfigRecord In ConfigRecords
+                clsCommunications.AddQ(clsCommand.ReadSetupData, Format(Record.Parameter, "0000"))
+            Next
+        Catch
+            MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        StartTransfer()
+    End Sub
+
+    Private Sub btnDownloadAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownloadAll.Click
+        Try
+            For Each Record As sConfigRecord In ConfigRecords
+                clsCommunications.AddQ(clsCommand.LoadSetupData, Format(Record.Parameter, "0000") & Record.DataType & Record.ObjectCtrl.Text)
+            Next
+            clsCommunications.AddQ(clsCommand.WriteToFlash)
+        Catch
+            MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        StartTransfer()
+    End Sub
+
+    Private Sub btnDownloadSingle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownloadSingle.Click
+        Try
+            For Each Record As sConfigRecord In ConfigRecords
+                If Record.Parameter = DownloadSingleParam Then
+                    clsCommunications.AddQ(clsCommand.LoadSetupData, Format(DownloadSingleParam, "0000") & Record.DataType & DownloadSingleData)
+                    clsCommunications.AddQ(clsCommand.WriteToFlash)
+                    Exit For
+                End If
+            Next
+        Catch
+            MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        StartTransfer()
+    End Sub
+
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click, btn2.Click, btn3.Click, btn4.Click, btn5.Click
+        For Each ConfigButton As sConfigButtons In ConfigButtons
+            If ConfigButton.ButtonCtrl Is sender Then clsCommunications.AddQ(clsCommand.ConfigCommand, ConfigButton.Data)
+        Next
+        StartTransfer()
+    End Sub
+
+    Private Sub ComDebugToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComDebugToolStripMenuItem.Click
+        frmComDebug.Show()
+    End Sub
+
+#End Region
+
 #Region " Tabs and Exit "
 
     Private Sub btnComSetupExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComSetupExit.Click
