@@ -81,12 +81,50 @@ Partial Public Class frmMain
                 NumericUpDown1.Value = NumericUpDown1.Maximum
         End Select
 
+        SendCalibrationValue(NumericUpDown1)
+    End Sub
+
+    ''' <summary>
+    ''' Sends a calibration box's value and marks it as sent.
+    ''' </summary>
+    Private Sub SendCalibrationValue(ByVal NumericUpDown1 As NumericUpDown)
         SendCalData(NumericUpDown1)
 
         Me.txtTest.Text = Me.txtTest.Text + vbCrLf + "Send " + CStr(NumericUpDown1.Value)
         ' White background and a cleared flag mark the value as sent.
         NumericUpDown1.BackColor = System.Drawing.Color.White      ' Make the background white.
         NumericValChanged = False
+    End Sub
+
+    Private Sub NumericUpDown_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown200.Enter, NumericUpDown201.Enter, NumericUpDown202.Enter, _
+        NumericUpDown210.Enter, NumericUpDown211.Enter, NumericUpDown212.Enter, NumericUpDown220.Enter, NumericUpDown221.Enter, NumericUpDown222.Enter, _
+        NumericUpDown230.Enter, NumericUpDown231.Enter, NumericUpDown232.Enter, NumericUpDown240.Enter, NumericUpDown241.Enter, NumericUpDown242.Enter
+        Dim UpDown As NumericUpDown = CType(sender, NumericUpDown)
+        UpDown.Select(0, UpDown.Text.Length)
+    End Sub
+
+    ''' <summary>
+    ''' The Enter key sends the box's value; any other key marks the value as not yet sent.
+    ''' </summary>
+    Private Sub NumericUpDown_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NumericUpDown200.KeyPress, NumericUpDown201.KeyPress, NumericUpDown202.KeyPress, _
+        NumericUpDown210.KeyPress, NumericUpDown211.KeyPress, NumericUpDown212.KeyPress, NumericUpDown220.KeyPress, NumericUpDown221.KeyPress, NumericUpDown222.KeyPress, _
+        NumericUpDown230.KeyPress, NumericUpDown231.KeyPress, NumericUpDown232.KeyPress, NumericUpDown240.KeyPress, NumericUpDown241.KeyPress, NumericUpDown242.KeyPress
+        Dim UpDown As NumericUpDown = CType(sender, NumericUpDown)
+        If e.KeyChar = ChrW(13) Then
+            SendCalibrationValue(UpDown)
+            e.Handled = True
+        Else
+            NumericValChanged = True
+            UpDown.BackColor = System.Drawing.Color.Yellow
+        End If
+    End Sub
+
+    Private Sub CalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalibrationToolStripMenuItem.Click
+        Mytabs.show(clsMyTabs.TabNames.TabCalibration)
+        Mytabs.SelectTab(clsMyTabs.TabNames.TabCalibration)
+        For Each Record As sConfigRecord In If(ConfigRecords, New sConfigRecord() {})
+            If Record.ConfigIndex >= 200 Then MyCalibrationTabs.show(CType((Record.ConfigIndex - 200) \ 10, clsMyCalibrationTabs.TabNames))
+        Next
     End Sub
     Private Sub SendCalData(ByVal UpDown As NumericUpDown)
         ' Internally the system for all control uses a look-up table to translate the text-numbers for controls into binary-hex numbers.
@@ -276,15 +314,7 @@ SecondStep:
                             Mytabs.show(clsMyTabs.TabNames.TabErrors)
                         End If
                     Case "R"
-                        For Each Record As sConfigRecord In If(ConfigRecords, New sConfigRecord() {})
-                            If Record.Parameter <> Parameter Or Record.ObjectCtrl Is Nothing Then Continue For
-                            If TypeOf Record.ObjectCtrl Is NumericUpDown Then
-                                Dim UpDown As NumericUpDown = CType(Record.ObjectCtrl, NumericUpDown)
-                                If IsNumeric(Reply) AndAlso CDec(Reply) >= UpDown.Minimum AndAlso CDec(Reply) <= UpDown.Maximum Then UpDown.Value = CDec(Reply)
-                            Else
-                                Record.ObjectCtrl.Text = Reply
-                            End If
-                        Next
+                        PutRecordValue(Parameter, Reply)
                     Case "M"
                         For Each Monitor As sConfigMonitors In If(ConfigMonitors, New sConfigMonitors() {})
                             If Monitor.Parameter = Parameter Then Monitor.LabelCtrl.Text = Reply
@@ -307,6 +337,56 @@ SecondStep:
                 tmrPolling.Stop()
                 FinishTransfer()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Puts a value into the control of each record with that parameter: a ComboBox's text, or a
+    ''' NumericUpDown's value when the text is a number within its range. False when no record has
+    ''' that parameter.
+    ''' </summary>
+    Private Function PutRecordValue(ByVal Parameter As Integer, ByVal Value As String) As Boolean
+        PutRecordValue = False
+        For Each Record As sConfigRecord In If(ConfigRecords, New sConfigRecord() {})
+            If Record.Parameter <> Parameter Or Record.ObjectCtrl Is Nothing Then Continue For
+            If TypeOf Record.ObjectCtrl Is NumericUpDown Then
+                Dim UpDown As NumericUpDown = CType(Record.ObjectCtrl, NumericUpDown)
+                If IsNumeric(Value) AndAlso CDec(Value) >= UpDown.Minimum AndAlso CDec(Value) <= UpDown.Maximum Then UpDown.Value = CDec(Value)
+            Else
+                Record.ObjectCtrl.Text = Value
+            End If
+            PutRecordValue = True
+        Next
+    End Function
+
+    Private Sub btnScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScan.Click, btnScan2.Click
+        If tmrPolling.Enabled Then
+            StopPolling()
+        Else
+            tmrPolling.Start()
+            btnScan.Text = "Stop"
+            btnScan2.Text = "Stop"
+        End If
+    End Sub
+
+    Private Sub StopPolling()
+        tmrPolling.Stop()
+        btnScan.Text = "Scan"
+        btnScan2.Text = "Scan"
+    End Sub
+
+    ''' <summary>
+    ''' Asks the device for every configured monitor's value once the queue is empty.
+    ''' </summary>
+    Private Sub tmrPolling_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrPolling.Tick
+        If Not clsCommunications.IsQueueEmpty Then Exit Sub
+        For Each Monitor As sConfigMonitors In If(ConfigMonitors, New sConfigMonitors() {})
+            clsCommunications.AddQ(clsCommand.Monitor, Format(Monitor.Parameter, "0000"))
+        Next
+        clsCommunications.StartTransmission()
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab IsNot TabMonitor1 And TabControl1.SelectedTab IsNot TabMonitor2 And TabControl1.SelectedTab IsNot TabMonitor3 Then StopPolling()
     End Sub
 
     ''' <summary>
@@ -388,6 +468,62 @@ SecondStep:
 
 #End Region
 
+#Region " User Settings and Clear All Data "
+
+    ''' <summary>
+    ''' Writes one "parameter,value" line for each configuration record, the value as its control
+    ''' shows it.
+    ''' </summary>
+    Friend Sub SaveUserSettings(ByVal FileName As String)
+        Dim Lines As New List(Of String)
+        For Each Record As sConfigRecord In ConfigRecords
+            Lines.Add(Record.Parameter & "," & Record.ObjectCtrl.Text)
+        Next
+        IO.File.WriteAllLines(FileName, Lines)
+    End Sub
+
+    ''' <summary>
+    ''' Puts each value of a user settings file into the control of the record with that parameter.
+    ''' A line that fits no record goes to the error log and shows the Errors tab.
+    ''' </summary>
+    Friend Sub OpenUserSettings(ByVal FileName As String)
+        Dim Lines() As String = IO.File.ReadAllLines(FileName)
+        For LineNumber As Integer = 1 To Lines.Length
+            Dim Fields() As String = Lines(LineNumber - 1).Split(New Char() {","c}, 2)
+            Dim Parameter As Integer
+            If Fields.Length = 2 AndAlso Integer.TryParse(Fields(0), Parameter) AndAlso PutRecordValue(Parameter, Fields(1)) Then Continue For
+            txtErrorLog.AppendText("Line " & LineNumber & ": " & Lines(LineNumber - 1) & vbCrLf)
+            Mytabs.show(clsMyTabs.TabNames.TabErrors)
+        Next
+    End Sub
+
+    Private Sub mnuSaveUserSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveUserSettings.Click
+        Dim Dialog As New SaveFileDialog With {.Filter = "User Settings Files (*.usr)|*.usr", .InitialDirectory = ProgramFolder}
+        If Dialog.ShowDialog() = DialogResult.OK Then SaveUserSettings(Dialog.FileName)
+    End Sub
+
+    Private Sub mnuOpenUserSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenUserSettings.Click
+        Dim Dialog As New OpenFileDialog With {.Filter = "User Settings Files (*.usr)|*.usr", .InitialDirectory = ProgramFolder}
+        If Dialog.ShowDialog() = DialogResult.OK Then OpenUserSettings(Dialog.FileName)
+    End Sub
+
+    Private Sub mnuClearAllData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClearAllData.Click
+        For Each Record As sConfigRecord In If(ConfigRecords, New sConfigRecord() {})
+            If TypeOf Record.ObjectCtrl Is NumericUpDown Then
+                CType(Record.ObjectCtrl, NumericUpDown).Value = CType(Record.ObjectCtrl, NumericUpDown).Minimum
+            ElseIf TypeOf Record.ObjectCtrl Is ComboBox Then
+                CType(Record.ObjectCtrl, ComboBox).SelectedIndex = -1
+                Record.ObjectCtrl.Text = ""
+            End If
+        Next
+        For Each Monitor As sConfigMonitors In If(ConfigMonitors, New sConfigMonitors() {})
+            Monitor.LabelCtrl.Text = "0.0"
+        Next
+        DownloadSingleData = ""
+    End Sub
+
+#End Region
+
 #Region " Tabs and Exit "
 
     Private Sub btnComSetupExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComSetupExit.Click
@@ -458,6 +594,16 @@ SecondStep:
         ' Mono leaves the first page hidden after clsTabs removes and reinserts it.
         TabStartup.Show()
         Timer2.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the Com Port and Baud Rate on exit. Under Mono the designer's bindings do not carry
+    ''' the combo boxes' choices back into the settings, so they are copied here.
+    ''' </summary>
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.ComPort = cboComPort.Text
+        My.Settings.BaudRate = cboBaud.Text
+        My.Settings.Save()
     End Sub
 
     ''' <summary>

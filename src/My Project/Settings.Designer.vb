@@ -1,7 +1,7 @@
 Namespace My
     ''' <summary>
     ''' The user's Com Port and Baud Rate, bound by the designer to cboComPort and cboBaud and saved
-    ''' when the program shuts down.
+    ''' when the main form closes.
     ''' </summary>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
@@ -13,10 +13,6 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
-
-        Public Sub New()
-            AddHandler My.Application.Shutdown, Sub(sender, e) Me.Save()
-        End Sub
 
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property ComPort() As String

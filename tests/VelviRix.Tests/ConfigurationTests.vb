@@ -15,7 +15,7 @@ Public Class ConfigurationTests
                 form.LoadConfigurationFile(ShippedFile)
                 Assert.Same(form.TabSetup1, form.TabControl1.SelectedTab)
                 Assert.Equal(New String() {"Device Address", "Gain", "Tag Name", "Output Mode"}, {form.lblSetup1.Text, form.lblSetup2.Text, form.lblSetup3.Text, form.lblSetup4.Text})
-                Assert.True(form.ComboBox1.Visible And form.ComboBox4.Visible)
+                Assert.Equal({form.ComboBox1, form.ComboBox2, form.ComboBox3, form.ComboBox4}, form.ConfigRecords.Take(4).Select(Function(record) record.ObjectCtrl))
                 Assert.Equal(ComboBoxStyle.Simple, form.ComboBox1.DropDownStyle)
                 Assert.Equal(ComboBoxStyle.DropDownList, form.ComboBox4.DropDownStyle)
                 Assert.Equal(New String() {"Off", "Low", "High"}, form.ComboBox4.Items.Cast(Of String).ToArray())
