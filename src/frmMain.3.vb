@@ -417,38 +417,22 @@ SecondStep:
         StartTransfer()
     End Sub
 
-    Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
+    ''' <summary>
+    ''' Read All queues a read of every record; Download All a load of every record's control text;
+    ''' Download Single a load of the record last edited. Both downloads end with WriteToFlash.
+    ''' </summary>
+    Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click, btnDownloadAll.Click, btnDownloadSingle.Click
         Try
             For Each Record As sConfigRecord In ConfigRecords
-                clsCommunications.AddQ(clsCommand.ReadSetupData, Format(Record.Parameter, "0000"))
-            Next
-        Catch
-            MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
-        End Try
-        StartTransfer()
-    End Sub
-
-    Private Sub btnDownloadAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownloadAll.Click
-        Try
-            For Each Record As sConfigRecord In ConfigRecords
-                clsCommunications.AddQ(clsCommand.LoadSetupData, Format(Record.Parameter, "0000") & Record.DataType & Record.ObjectCtrl.Text)
-            Next
-            clsCommunications.AddQ(clsCommand.WriteToFlash)
-        Catch
-            MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
-        End Try
-        StartTransfer()
-    End Sub
-
-    Private Sub btnDownloadSingle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownloadSingle.Click
-        Try
-            For Each Record As sConfigRecord In ConfigRecords
-                If Record.Parameter = DownloadSingleParam Then
+                If sender Is btnRead Then
+                    clsCommunications.AddQ(clsCommand.ReadSetupData, Format(Record.Parameter, "0000"))
+                ElseIf sender Is btnDownloadAll Then
+                    clsCommunications.AddQ(clsCommand.LoadSetupData, Format(Record.Parameter, "0000") & Record.DataType & Record.ObjectCtrl.Text)
+                ElseIf Record.Parameter = DownloadSingleParam Then
                     clsCommunications.AddQ(clsCommand.LoadSetupData, Format(DownloadSingleParam, "0000") & Record.DataType & DownloadSingleData)
-                    clsCommunications.AddQ(clsCommand.WriteToFlash)
-                    Exit For
                 End If
             Next
+            If sender IsNot btnRead Then clsCommunications.AddQ(clsCommand.WriteToFlash)
         Catch
             MsgBox("Error collecting configuration records.  Make sure a configuration file is loaded.", MsgBoxStyle.Exclamation, "Error")
         End Try
