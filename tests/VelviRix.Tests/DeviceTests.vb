@@ -12,6 +12,19 @@ Public Class DeviceTests
         Assert.True(Ui.WaitFor(Function() Ui.Main.btnRead.Enabled And Not Ui.Main.ProgressBar1.Visible))
     End Sub
 
+    ''' <summary>
+    ''' Opens Com Debug from the Tools menu, runs the test with it and closes it again.
+    ''' </summary>
+    Private Shared Sub WithComDebug(ByVal test As Action(Of frmComDebug))
+        Ui.Main.ComDebugToolStripMenuItem.PerformClick()
+        Dim debug = Application.OpenForms.OfType(Of frmComDebug).Single()
+        Try
+            test(debug)
+        Finally
+            debug.Close()
+        End Try
+    End Sub
+
     Friend Shared Function LoadShippedFile() As frmMain
         Ui.Main.LoadConfigurationFile(ConfigurationTests.ShippedFile)
         Return Ui.Main
@@ -74,15 +87,12 @@ Public Class DeviceTests
         Ui.Run(
             Sub()
                 Dim form = LoadShippedFile()
-                form.ComDebugToolStripMenuItem.PerformClick()
-                Dim debug = Application.OpenForms.OfType(Of frmComDebug).Single()
-                Try
-                    ClickAndWait(form.btn1)
-                    Assert.Equal({ChrW(2) & "CRESET", "OK"}, debug.rtxtAscii.Lines.Where(Function(line) line <> "").ToArray())
-                    Assert.Contains("02 43 52 45 53 45 54 0D", debug.rtxtHex.Text)
-                Finally
-                    debug.Close()
-                End Try
+                WithComDebug(
+                    Sub(debug)
+                        ClickAndWait(form.btn1)
+                        Assert.Equal({ChrW(2) & "CRESET", "OK"}, debug.rtxtAscii.Lines.Where(Function(line) line <> "").ToArray())
+                        Assert.Contains("02 43 52 45 53 45 54 0D", debug.rtxtHex.Text)
+                    End Sub)
             End Sub)
     End Sub
 
@@ -90,20 +100,17 @@ Public Class DeviceTests
     Public Sub ComDebugTestAndRadioTabsShowTheDevicesAnswers()
         Ui.Run(
             Sub()
-                Ui.Main.ComDebugToolStripMenuItem.PerformClick()
-                Dim debug = Application.OpenForms.OfType(Of frmComDebug).Single()
-                Try
-                    debug.TabControl1.SelectedTab = debug.Test
-                    debug.txtSerial.Text = "CPING"
-                    debug.btnSend.PerformClick()
-                    Assert.True(Ui.WaitFor(Function() debug.rtxtTest.Text.Contains("OK")))
-                    debug.TabControl1.SelectedIndex = 3
-                    debug.txtSerialRadio.Text = "hello radio"
-                    debug.btnSendRadio.PerformClick()
-                    Assert.True(Ui.WaitFor(Function() debug.rtxtRadio.Text.Contains("hello radio")))
-                Finally
-                    debug.Close()
-                End Try
+                WithComDebug(
+                    Sub(debug)
+                        debug.TabControl1.SelectedTab = debug.Test
+                        debug.txtSerial.Text = "CPING"
+                        debug.btnSend.PerformClick()
+                        Assert.True(Ui.WaitFor(Function() debug.rtxtTest.Text.Contains("OK")))
+                        debug.TabControl1.SelectedIndex = 3
+                        debug.txtSerialRadio.Text = "hello radio"
+                        debug.btnSendRadio.PerformClick()
+                        Assert.True(Ui.WaitFor(Function() debug.rtxtRadio.Text.Contains("hello radio")))
+                    End Sub)
             End Sub)
     End Sub
 
