@@ -60,6 +60,7 @@ errhand:
                 tp = TabPages(i).TabPage
                 If mTabControl.TabPages.Contains(tp) Then Exit Sub
                 mTabControl.TabPages.Insert(j, tp)
+                ShowSelectedPage()
                 Exit Sub
             End If
         Next i
@@ -79,6 +80,7 @@ errhand:
                 If mTabControl.TabPages.ContainsKey(TabName) Then
                     TabPages(i).TabPage = mTabControl.TabPages(TabName)
                     mTabControl.TabPages.RemoveByKey(TabName)
+                    ShowSelectedPage()
                 End If
 
                 Exit Sub
@@ -94,6 +96,17 @@ errhand:
         ' Errors, such as selecting a hidden tab, are ignored.
         On Error Resume Next
         mTabControl.SelectTab(TabName)
+        ShowSelectedPage()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the selected tab's page and hides the others. Mono's TabControl leaves the old page
+    ''' drawn when a page is inserted or removed and the selected index keeps its number.
+    ''' </summary>
+    Private Sub ShowSelectedPage()
+        For Each tp As TabPage In mTabControl.TabPages
+            If tp Is mTabControl.SelectedTab Then tp.Show() Else tp.Hide()
+        Next
     End Sub
 
     Public WriteOnly Property TabControl() As TabControl

@@ -69,11 +69,12 @@ Public Class frmComDebug
             frmMain.clsCommunications.CommunicationsModeProperty = clsCommunications.CommunicationsMode.ControlCharacter
         End If
 
-        ' Index 2 is the Test tab. Polling stops and both scan buttons read "Scan" again.
+        ' Index 2 is the Test tab. Polling stops and every scan button reads "Scan" again.
         If TabControl1.SelectedIndex = 2 Then
             frmMain.tmrPolling.Enabled = False
             frmMain.btnScan.Text = "Scan"
             frmMain.btnScan2.Text = "Scan"
+            frmMain.btnScan3.Text = "Scan"
         End If
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class frmMain
         'This subroutine will configure the Data Entry Name, Minimum Data Range and Maximum Data Value for each Data Entry field
         For I = 0 To ConfigRecords.GetUpperBound(0)
             ' Indexes 1 to 98 pair lblSetupN with ComboBoxN. Indexes 200 and up pair
-            ' NumericUpDownN with LabelN, and only the fourteen values listed below are accepted.
+            ' NumericUpDownN with LabelN, and only the fifteen values listed below are accepted.
             Select Case ConfigRecords(I).ConfigIndex 'Config Item Index for this item
                 Case 1 'Connects configuration data with the text box that the user will be entering data into for editing the Data Entry Parameter for this MUX modules on the Setup Tab
                     CurrentLabel = lblSetup1
@@ -342,6 +342,9 @@ Partial Public Class frmMain
                 Case 221
                     CurrentNumericUpDown = NumericUpDown221
                     CurrentLabel = Label221
+                Case 222
+                    CurrentNumericUpDown = NumericUpDown222
+                    CurrentLabel = Label222
                 Case 230
                     CurrentNumericUpDown = NumericUpDown230
                     CurrentLabel = Label230

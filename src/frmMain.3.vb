@@ -358,13 +358,14 @@ SecondStep:
         Next
     End Function
 
-    Private Sub btnScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScan.Click, btnScan2.Click
+    Private Sub btnScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScan.Click, btnScan2.Click, btnScan3.Click
         If tmrPolling.Enabled Then
             StopPolling()
         Else
             tmrPolling.Start()
             btnScan.Text = "Stop"
             btnScan2.Text = "Stop"
+            btnScan3.Text = "Stop"
         End If
     End Sub
 
@@ -372,6 +373,7 @@ SecondStep:
         tmrPolling.Stop()
         btnScan.Text = "Scan"
         btnScan2.Text = "Scan"
+        btnScan3.Text = "Scan"
     End Sub
 
     ''' <summary>
@@ -523,6 +525,7 @@ SecondStep:
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        My.Settings.ComPort = cboComPort.Text
         Timer2_Tick(sender, e)
     End Sub
 
@@ -575,8 +578,6 @@ SecondStep:
         Mytabs.TabControl = TabControl1
         MyCalibrationTabs = New clsMyCalibrationTabs
         MyCalibrationTabs.TabControl = TabControl2
-        ' Mono leaves the first page hidden after clsTabs removes and reinserts it.
-        TabStartup.Show()
         Timer2.Start()
     End Sub
 

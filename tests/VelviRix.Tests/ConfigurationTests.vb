@@ -60,17 +60,35 @@ Public Class ConfigurationTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The selected tab's page is the one drawn, and no other.
+    ''' </summary>
+    Private Shared Sub AssertDrawn(ByVal page As TabPage)
+        Dim tabs = DirectCast(page.Parent, TabControl)
+        Assert.Same(page, tabs.SelectedTab)
+        Assert.Equal({page.Name}, tabs.TabPages.Cast(Of TabPage).Where(Function(shown) shown.Visible).Select(Function(shown) shown.Name))
+    End Sub
+
     <Fact>
-    Public Sub ExitButtonHidesItsTabAndTheViewMenuShowsItAgain()
+    Public Sub SelectedTabsPageIsDrawnAfterTheViewMenuAndExitButtonsShowAndHideTabs()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"Version,Broken", "1,Speed without the rest"})
         Ui.Run(
             Sub()
-                Dim form = Ui.Main
+                Dim form = DeviceTests.LoadShippedFile()
+                form.CalibrationToolStripMenuItem.PerformClick()
+                AssertDrawn(form.TabControl2.SelectedTab)
                 form.ConfigInformationToolStripMenuItem.PerformClick()
-                Assert.Same(form.TabConfig, form.TabControl1.SelectedTab)
+                AssertDrawn(form.TabConfig)
                 form.btnConfigExit.PerformClick()
                 Assert.DoesNotContain("TabConfig", Names(form.TabControl1))
                 form.ConfigInformationToolStripMenuItem.PerformClick()
-                Assert.Contains("TabConfig", Names(form.TabControl1))
+                AssertDrawn(form.TabConfig)
+                form.LoadConfigurationFile(file)
+                form.btnClearErrors.PerformClick()
+                form.ErrorLogToolStripMenuItem.PerformClick()
+                AssertDrawn(form.TabErrors)
             End Sub)
+        IO.File.Delete(file)
     End Sub
 End Class

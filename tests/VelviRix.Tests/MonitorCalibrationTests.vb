@@ -23,13 +23,55 @@ Public Class MonitorCalibrationTests
     End Sub
 
     <Fact>
+    Public Sub Monitor3ScanShowsTheDeviceValueAndStopsOnTheSecondPress()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"Version,M3", "119,1,Device Address"})
+        Ui.Run(
+            Sub()
+                Dim form = DeviceTests.LoadShippedFile()
+                form.ComboBox1.Text = "31"
+                DeviceTests.ClickAndWait(form.btnDownloadAll)
+                form.LoadConfigurationFile(file)
+                form.TabControl1.SelectedTab = form.TabMonitor3
+                form.btnScan3.PerformClick()
+                Assert.Equal("Stop", form.btnScan3.Text)
+                Assert.True(Ui.WaitFor(Function() form.lblMonitor19.Text = "31"))
+                form.btnScan3.PerformClick()
+                Assert.False(form.tmrPolling.Enabled)
+                Assert.Equal("Scan", form.btnScan3.Text)
+            End Sub)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub Cal2RecordsOpenWithoutAMessageAndDownloadAllSendsThem()
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"Version,C2", "220,220,4mA DAC,4,I,0,4095,4", "221,221,20mA DAC,4,I,0,4095,4", "222,222,Output 2 (mA),3,I,4,20,2", "230,230,4mA DAC,4,I,0,4095,4"})
+        Ui.Run(
+            Sub()
+                Dim form = Ui.Main
+                Assert.Equal(0, Ui.MessageBoxesClosedDuring(Sub() form.LoadConfigurationFile(file)))
+                Assert.Same(form.NumericUpDown230, form.ConfigRecords(3).ObjectCtrl)
+                form.CalibrationToolStripMenuItem.PerformClick()
+                Assert.Contains(form.Cal2, form.TabControl2.TabPages.Cast(Of TabPage))
+                Assert.Equal({4D, 20D}, {form.NumericUpDown222.Minimum, form.NumericUpDown222.Maximum})
+                form.NumericUpDown222.Value = 17
+                DeviceTests.ClickAndWait(form.btnDownloadAll)
+                form.NumericUpDown222.Value = 4
+                DeviceTests.ClickAndWait(form.btnRead)
+                Assert.Equal(17D, form.NumericUpDown222.Value)
+            End Sub)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
     Public Sub CalibrationShowsItsTabsAndOutputMaxSendsTheMaximum()
         Ui.Run(
             Sub()
                 Dim form = DeviceTests.LoadShippedFile()
                 form.CalibrationToolStripMenuItem.PerformClick()
                 Assert.Same(form.TabCalibration, form.TabControl1.SelectedTab)
-                Assert.Equal({"Cal0", "Cal1"}, form.TabControl2.TabPages.Cast(Of TabPage).Select(Function(page) page.Name).ToArray())
+                Assert.Contains(form.Cal1, form.TabControl2.TabPages.Cast(Of TabPage))
                 form.TabControl2.SelectedTab = form.Cal0
                 DeviceTests.ClickAndWait(form.btnCal0Max)
                 form.NumericUpDown202.Value = 4

@@ -67,6 +67,26 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Runs the action, closing every message box it opens after a second, and returns how many
+    ''' were closed, so that a test fails where the program would wait for a user.
+    ''' </summary>
+    Function MessageBoxesClosedDuring(ByVal action As Action) As Integer
+        Dim closed As Integer
+        Dim closer As New Windows.Forms.Timer With {.Interval = 1000}
+        AddHandler closer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot MainForm).ToArray()
+                    open.Close()
+                    closed += 1
+                Next
+            End Sub
+        closer.Start()
+        action()
+        closer.Dispose()
+        Return closed
+    End Function
+
+    ''' <summary>
     ''' Raises a control's event through its protected On... method, as Windows Forms does.
     ''' </summary>
     Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
