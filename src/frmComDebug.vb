@@ -71,10 +71,7 @@ Public Class frmComDebug
 
         ' Index 2 is the Test tab. Polling stops and every scan button reads "Scan" again.
         If TabControl1.SelectedIndex = 2 Then
-            frmMain.tmrPolling.Enabled = False
-            frmMain.btnScan.Text = "Scan"
-            frmMain.btnScan2.Text = "Scan"
-            frmMain.btnScan3.Text = "Scan"
+            frmMain.StopPolling()
         End If
     End Sub
 

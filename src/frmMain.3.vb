@@ -369,7 +369,7 @@ SecondStep:
         End If
     End Sub
 
-    Private Sub StopPolling()
+    Friend Sub StopPolling()
         tmrPolling.Stop()
         btnScan.Text = "Scan"
         btnScan2.Text = "Scan"
