@@ -6,12 +6,13 @@ Public Class clsTabs
         Public Visible As Boolean
     End Structure
 
-    Private TabPages() As sTabInfo
     ''' <summary>
-    ''' Not serialized; set TabControl again after deserializing.
+    ''' The pages, the control and the count are not serialized, as tab pages cannot be; set
+    ''' TabControl and Initialize each tab again after deserializing.
     ''' </summary>
+    <NonSerialized()> Private TabPages() As sTabInfo
     <NonSerialized()> Private mTabControl As TabControl
-    Private NrOfTabs As Integer
+    <NonSerialized()> Private NrOfTabs As Integer
 
     ''' <summary>
     ''' Returns False on success and True on any error, such as an unset control or an unknown tab

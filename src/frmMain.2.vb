@@ -363,11 +363,11 @@ Partial Public Class frmMain
                 Case 242
                     CurrentNumericUpDown = NumericUpDown242
                     CurrentLabel = Label242
-                ' This leaves the whole loop, not just this record, so every record after an
-                ' unknown index stays unbound and its controls stay as they were.
+                ' This skips only this record, which stays unbound; the records after it are
+                ' still bound.
                 Case Else
                     MsgBox("Invalid Config File Index Value for User Interface Data Entry Items", MsgBoxStyle.Critical)
-                    Exit Sub
+                    Continue For
             End Select
             ' Setup tabs hold fourteen entries each: 1 to 14 on TabSetup1, 15 to 28 on TabSetup2,
             ' and so on up to 85 to 98 on TabSetup7. For example, index 30 is not below 29 but is
@@ -594,7 +594,7 @@ Partial Public Class frmMain
         ' Only yellow boxes are turned back to white. A box left red by a failed range check stays
         ' red until it takes focus itself.
         For I = 0 To ConfigRecords.GetUpperBound(0)
-            If ConfigRecords(I).ObjectStyle < 3 Then
+            If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
                 If CType(ConfigRecords(I).ObjectCtrl, ComboBox).BackColor = Color.Yellow Then
                     CType(ConfigRecords(I).ObjectCtrl, ComboBox).BackColor = Color.White
                 End If
@@ -605,7 +605,7 @@ Partial Public Class frmMain
 
         CurrentBox = CType(sender, ComboBox)
         For I = 0 To ConfigRecords.GetUpperBound(0)
-            If ConfigRecords(I).ObjectStyle < 3 Then
+            If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
                 ' Records are matched to the sender by control Name, and the first match wins.
                 If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
                     ConfigRecords(I).LabelCtrl.BackColor = Color.Yellow
@@ -635,7 +635,7 @@ Partial Public Class frmMain
         'This code retrieves the current box limit properties for the current textbox used by the index to locate params information in the table
 
         For I As Integer = 0 To ConfigRecords.GetUpperBound(0)
-            If ConfigRecords(I).ObjectStyle < 3 Then
+            If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
                 If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
                     MinValue = CType(ConfigRecords(I).MinLimit, Single)
                     MaxValue = CType(ConfigRecords(I).MaxLimit, Single)
@@ -654,9 +654,9 @@ Partial Public Class frmMain
             ' A DataType of "S", in either case, skips the numeric check. Any other type,
             ' including an empty one, is parsed as a number.
             If UCase(Param) <> "S" Then
-                ' Text that does not parse as a number makes CType throw here. A lone "." is one
-                ' example, and the key filter lets it through.
-                value = CType(CurrentBox.Text, Single)
+                ' Text that does not parse as a number, such as a lone "." that the key filter lets
+                ' through, fails the check below like an out-of-range number.
+                If IsNumeric(CurrentBox.Text) Then value = CType(CurrentBox.Text, Single)
                 ' DownloadSingleData takes the typed text before the range test, so an
                 ' out-of-range entry is still stored. The red box and the error text are the only
                 ' result of a failed check.
@@ -664,7 +664,7 @@ Partial Public Class frmMain
                 ' Both limits are inclusive. With MinLimit 0 and MaxLimit 100, typing 150 turns
                 ' the box red with white text and shows "Number must be between 0 and 100". Typing
                 ' 100 passes.
-                If value > MaxValue Or value < MinValue Then
+                If Not IsNumeric(CurrentBox.Text) Or value > MaxValue Or value < MinValue Then
                     CurrentBox.BackColor = Color.Red
                     CurrentBox.ForeColor = Color.White
                     ErrorProvider1.SetError(CurrentBox, "Number must be between " & MinValue & " and " & MaxValue)
@@ -686,7 +686,7 @@ Partial Public Class frmMain
         CurrentBox = CType(sender, ComboBox)
         'This code retrieves the current box parameter type for the current textbox used by the index to locate params information in the table
         For I As Integer = 0 To ConfigRecords.GetUpperBound(0)
-            If ConfigRecords(I).ObjectStyle < 3 Then
+            If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
                 If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
                     ' Assigning the upper-cased DataType to a Char keeps only its first character,
                     ' so "Float" is treated as "F" and "int" as "I".

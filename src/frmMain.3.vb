@@ -146,7 +146,7 @@ Partial Public Class frmMain
             If (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericPot) _
                 Or (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericLog) Then
                 Dim TagUpDown As NumericUpDown = CType(Me.ConfigRecords(V0num).ObjectCtrl, NumericUpDown)
-                If (TagUpDown.Name = UpDown.Name) Then
+                If TagUpDown IsNot Nothing AndAlso TagUpDown.Name = UpDown.Name Then
 
                     Dim junk As Byte
                     junk = CType(Me.ConfigRecords(V0num).Parameter, Byte)
@@ -420,8 +420,8 @@ SecondStep:
     End Sub
 
     ''' <summary>
-    ''' Read All queues a read of every record; Download All a load of every record's control text;
-    ''' Download Single a load of the record last edited. Both downloads end with WriteToFlash.
+    ''' Read All queues a read of every record; Download All a load of every bound record's control
+    ''' text; Download Single a load of the record last edited. Both downloads end with WriteToFlash.
     ''' </summary>
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click, btnDownloadAll.Click, btnDownloadSingle.Click
         Try
@@ -429,7 +429,7 @@ SecondStep:
                 If sender Is btnRead Then
                     clsCommunications.AddQ(clsCommand.ReadSetupData, Format(Record.Parameter, "0000"))
                 ElseIf sender Is btnDownloadAll Then
-                    clsCommunications.AddQ(clsCommand.LoadSetupData, Format(Record.Parameter, "0000") & Record.DataType & Record.ObjectCtrl.Text)
+                    If Record.ObjectCtrl IsNot Nothing Then clsCommunications.AddQ(clsCommand.LoadSetupData, Format(Record.Parameter, "0000") & Record.DataType & Record.ObjectCtrl.Text)
                 ElseIf Record.Parameter = DownloadSingleParam Then
                     clsCommunications.AddQ(clsCommand.LoadSetupData, Format(DownloadSingleParam, "0000") & Record.DataType & DownloadSingleData)
                 End If
@@ -457,13 +457,13 @@ SecondStep:
 #Region " User Settings and Clear All Data "
 
     ''' <summary>
-    ''' Writes one "parameter,value" line for each configuration record, the value as its control
-    ''' shows it.
+    ''' Writes one "parameter,value" line for each configuration record that has a control, the value
+    ''' as that control shows it.
     ''' </summary>
     Friend Sub SaveUserSettings(ByVal FileName As String)
         Dim Lines As New List(Of String)
         For Each Record As sConfigRecord In ConfigRecords
-            Lines.Add(Record.Parameter & "," & Record.ObjectCtrl.Text)
+            If Record.ObjectCtrl IsNot Nothing Then Lines.Add(Record.Parameter & "," & Record.ObjectCtrl.Text)
         Next
         IO.File.WriteAllLines(FileName, Lines)
     End Sub
