@@ -14,85 +14,85 @@ Partial Public Class frmMain
         Dim MinMidMaxflag As Integer = 0
         ' Default keeps the variable non-Nothing. An unmatched name leaves the flag at 0, so the
         ' current value is sent unchanged.
-        Dim NumericUpDown1 As NumericUpDown = Me.NumericUpDown202
+        Dim UpDown As NumericUpDown = Me.NumericUpDown202
 
         ' Dispatch is by button Name, so renaming a button in the designer drops it to the
         ' defaults below.
         Select Case CType(sender, System.Windows.Forms.Button).Name
             Case Is = "btnCal0Min"
-                NumericUpDown1 = Me.NumericUpDown202
+                UpDown = Me.NumericUpDown202
                 MinMidMaxflag = 1
             Case Is = "btnCal0Mid"
-                NumericUpDown1 = Me.NumericUpDown202
+                UpDown = Me.NumericUpDown202
                 MinMidMaxflag = 2
             Case Is = "btnCal0Max"
-                NumericUpDown1 = Me.NumericUpDown202
+                UpDown = Me.NumericUpDown202
                 MinMidMaxflag = 3
             Case Is = "btnCal1Min"
-                NumericUpDown1 = Me.NumericUpDown212
+                UpDown = Me.NumericUpDown212
                 MinMidMaxflag = 1
             Case Is = "btnCal1Mid"
-                NumericUpDown1 = Me.NumericUpDown212
+                UpDown = Me.NumericUpDown212
                 MinMidMaxflag = 2
             Case Is = "btnCal1Max"
-                NumericUpDown1 = Me.NumericUpDown212
+                UpDown = Me.NumericUpDown212
                 MinMidMaxflag = 3
 
             Case Is = "btnCal2Min"
-                NumericUpDown1 = Me.NumericUpDown222
+                UpDown = Me.NumericUpDown222
                 MinMidMaxflag = 1
             Case Is = "btnCal2Mid"
-                NumericUpDown1 = Me.NumericUpDown222
+                UpDown = Me.NumericUpDown222
                 MinMidMaxflag = 2
             Case Is = "btnCal2Max"
-                NumericUpDown1 = Me.NumericUpDown222
+                UpDown = Me.NumericUpDown222
                 MinMidMaxflag = 3
             Case Is = "btnCal3Min"
-                NumericUpDown1 = Me.NumericUpDown232
+                UpDown = Me.NumericUpDown232
                 MinMidMaxflag = 1
             Case Is = "btnCal3Mid"
-                NumericUpDown1 = Me.NumericUpDown232
+                UpDown = Me.NumericUpDown232
                 MinMidMaxflag = 2
             Case Is = "btnCal3Max"
-                NumericUpDown1 = Me.NumericUpDown232
+                UpDown = Me.NumericUpDown232
                 MinMidMaxflag = 3
 
             Case Is = "btnCal4Min"
-                NumericUpDown1 = Me.NumericUpDown242
+                UpDown = Me.NumericUpDown242
                 MinMidMaxflag = 1
             Case Is = "btnCal4Mid"
-                NumericUpDown1 = Me.NumericUpDown242
+                UpDown = Me.NumericUpDown242
                 MinMidMaxflag = 2
             Case Is = "btnCal4Max"
-                NumericUpDown1 = Me.NumericUpDown242
+                UpDown = Me.NumericUpDown242
                 MinMidMaxflag = 3
         End Select
 
         Select Case MinMidMaxflag
             Case 1
-                NumericUpDown1.Value = NumericUpDown1.Minimum
+                UpDown.Value = UpDown.Minimum
             Case 2
                 ' Midpoint of the control's range, kept as a Decimal so odd spans are not
                 ' truncated. For example, Minimum 0 and Maximum 255 give 127.5, and Minimum 0 and
                 ' Maximum 10 give 5. The result always lies within the range, so the Value setter
                 ' accepts it.
-                NumericUpDown1.Value = CType(NumericUpDown1.Minimum + (NumericUpDown1.Maximum - NumericUpDown1.Minimum) / 2, Decimal)
+                UpDown.Value = CType(UpDown.Minimum + (UpDown.Maximum - UpDown.Minimum) / 2, Decimal)
             Case 3
-                NumericUpDown1.Value = NumericUpDown1.Maximum
+                UpDown.Value = UpDown.Maximum
         End Select
 
-        SendCalibrationValue(NumericUpDown1)
+        SendCalibrationValue(UpDown)
     End Sub
 
     ''' <summary>
     ''' Sends a calibration box's value and marks it as sent.
     ''' </summary>
-    Private Sub SendCalibrationValue(ByVal NumericUpDown1 As NumericUpDown)
-        SendCalData(NumericUpDown1)
+    Private Sub SendCalibrationValue(ByVal UpDown As NumericUpDown)
+        SendCalData(UpDown)
 
-        Me.txtTest.Text = Me.txtTest.Text + vbCrLf + "Send " + CStr(NumericUpDown1.Value)
+        Me.txtTest.Text = Me.txtTest.Text + vbCrLf + "Send " + CStr(UpDown.Value)
         ' White background and a cleared flag mark the value as sent.
-        NumericUpDown1.BackColor = System.Drawing.Color.White      ' Make the background white.
+        UpDown.BackColor = System.Drawing.Color.White      ' Make the background white.
         NumericValChanged = False
     End Sub
 
@@ -133,7 +133,7 @@ Partial Public Class frmMain
         '   where the gui is still active and has control of formats.
         Dim feedback As String = ""
         Dim datatype As String = ""
-        Dim V0num As Integer
+        Dim RecordIndex As Integer
 
         Dim sParam As String = ""
         ' On success the buttons stay disabled here. They are re-enabled here only when no
@@ -142,19 +142,19 @@ Partial Public Class frmMain
 
         ' The first record whose control has the same Name wins, so control names must be unique
         ' among numeric records.
-        For V0num = 0 To Me.ConfigRecords.GetUpperBound(0)
-            If (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericPot) _
-                Or (Me.ConfigRecords(V0num).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericLog) Then
-                Dim TagUpDown As NumericUpDown = CType(Me.ConfigRecords(V0num).ObjectCtrl, NumericUpDown)
+        For RecordIndex = 0 To Me.ConfigRecords.GetUpperBound(0)
+            If (Me.ConfigRecords(RecordIndex).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericPot) _
+                Or (Me.ConfigRecords(RecordIndex).ObjectStyle = sConfigRecord.ObjectStyleValues.NumericLog) Then
+                Dim TagUpDown As NumericUpDown = CType(Me.ConfigRecords(RecordIndex).ObjectCtrl, NumericUpDown)
                 If TagUpDown IsNot Nothing AndAlso TagUpDown.Name = UpDown.Name Then
 
                     Dim junk As Byte
-                    junk = CType(Me.ConfigRecords(V0num).Parameter, Byte)
+                    junk = CType(Me.ConfigRecords(RecordIndex).Parameter, Byte)
 
                     ' The parameter is zero padded to four digits, so Parameter 7 becomes "0007".
                     ' The payload is that, then the data type, then the control's displayed text.
-                    sParam = Format(Me.ConfigRecords(V0num).Parameter, "0000")
-                    datatype = Me.ConfigRecords(V0num).DataType
+                    sParam = Format(Me.ConfigRecords(RecordIndex).Parameter, "0000")
+                    datatype = Me.ConfigRecords(RecordIndex).DataType
                     ' The text shown in the control is what gets sent, not Value. The device uses
                     ' it exactly as formatted.
                     feedback = TagUpDown.Text
@@ -162,19 +162,19 @@ Partial Public Class frmMain
                 End If
             End If
         Next
-' If no record matches, V0num ends one past the upper bound but feedback stays empty.
-' ConfigRecords(V0num) is then never read.
+' If no record matches, RecordIndex ends one past the upper bound but feedback stays empty.
+' ConfigRecords(RecordIndex) is then never read.
 SecondStep:
 
         If feedback <> "" Then
             ' Log and pot controls are queued under different message codes. Any other style
             ' queues nothing but still starts transmission.
-            Select Case (Me.ConfigRecords(V0num).ObjectStyle)
+            Select Case (Me.ConfigRecords(RecordIndex).ObjectStyle)
 
                 Case sConfigRecord.ObjectStyleValues.NumericLog
-                    clsCommunications.AddQ(76, sParam + datatype + feedback)
+                    clsCommunications.AddQ(clsCommand.LoadSetupData, sParam + datatype + feedback)
                 Case sConfigRecord.ObjectStyleValues.NumericPot
-                    clsCommunications.AddQ(84, sParam + datatype + feedback)
+                    clsCommunications.AddQ(clsCommand.Test, sParam + datatype + feedback)
             End Select
 
             clsCommunications.StartTransmission()
