@@ -196,16 +196,16 @@ Public Class clsCommunications
                 If .IsOpen Then .Close()
                 .BaudRate = CInt(value)
                 Select Case .BaudRate
-                    Case "9600"
+                    Case 9600
                         Me.CurrentTransaction.ResponseTimeout = 500
                         Me.CurrentTransaction.TurnaroundTimeout = 50
-                    Case "19200"
+                    Case 19200
                         Me.CurrentTransaction.ResponseTimeout = 100
                         Me.CurrentTransaction.TurnaroundTimeout = 50
-                    Case "57600"
+                    Case 57600
                         Me.CurrentTransaction.ResponseTimeout = 100
                         Me.CurrentTransaction.TurnaroundTimeout = 50
-                    Case "115200"
+                    Case 115200
                         Me.CurrentTransaction.ResponseTimeout = 100
                         Me.CurrentTransaction.TurnaroundTimeout = 50
                 End Select
@@ -294,7 +294,6 @@ Public Class clsCommunications
         If TXbuffer(0) <> Nothing Then
             Send(TXbuffer)
         Else
-            TXbuffer(0) = Nothing
             RaiseEvent ComMessage(CommMessage.FinishedQueue, pEmptyByte, pEmptyByte)
         End If
     End Sub
@@ -336,7 +335,6 @@ Public Class clsCommunications
             Me.CurrentTransaction.State = CommState.WaitingForReply
             Me.tmrCommunicationsMain.Enabled = True
         Catch ex As Exception
-            ex.ToString()
             RaiseEvent ComMessage(CommMessage.ErrorWrite, pEmptyByte, Me.CurrentTransaction.Request)
             ResetTransaction()
             Exit Sub
@@ -394,7 +392,6 @@ Public Class clsCommunications
                         Me.CurrentTransaction.State = CommState.Processing
                     End If
                 Case CommunicationsMode.ControlCharacter
-                    Dim iTermination As Byte = CByte("13")
                     ' The reply is complete once the termination byte (13 by default) appears
                     ' anywhere in it.
                     If Array.IndexOf(Me.CurrentTransaction.Reply, pTerminationChar) >= 0 Then
@@ -522,10 +519,8 @@ Public Class clsCommunications
     ''' Nothing.
     ''' </summary>
     Public Function ReadQ() As Byte()
-        Dim temp(0) As Byte
-        If SerialQ.Count = 0 Then Return temp
-        temp = CType(SerialQ.Dequeue, Byte())
-        Return temp
+        If SerialQ.Count = 0 Then Return New Byte(0) {}
+        Return CType(SerialQ.Dequeue, Byte())
     End Function
 
     Public Sub ClearQueue()
@@ -533,13 +528,11 @@ Public Class clsCommunications
     End Sub
 
     Public Function IsQueueEmpty() As Boolean
-        If SerialQ.Count = 0 Then Return True
-        Return False
+        Return SerialQ.Count = 0
     End Function
 
-    Public Overloads Function QueueContents() As Integer
-        Dim temp As Integer = SerialQ.Count
-        Return temp
+    Public Function QueueContents() As Integer
+        Return SerialQ.Count
     End Function
 
     '''<summary>Add command to SerialQ.</summary>
@@ -556,9 +549,7 @@ Public Class clsCommunications
             If pCommunicationsMode <> CommunicationsMode.ReceiveLength Then
                 CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
             End If
-            Dim temp As Byte() = CommandStream.ToArray()
-
-            SerialQ.Enqueue(temp)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
@@ -578,9 +569,7 @@ Public Class clsCommunications
             CommandStream.Write(StringBytes, 0, StringBytes.Length)
             CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
 
-            StringBytes = CommandStream.ToArray()
-
-            SerialQ.Enqueue(StringBytes)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
@@ -597,9 +586,7 @@ Public Class clsCommunications
             CommandStream.WriteByte(Command)
             CommandStream.Write(Data, 0, Data.Length)
             CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
-            Dim temp As Byte() = CommandStream.ToArray()
-
-            SerialQ.Enqueue(temp)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
@@ -616,9 +603,7 @@ Public Class clsCommunications
             CommandStream.Write(StringBytes, 0, StringBytes.Length)
             CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
 
-            StringBytes = CommandStream.ToArray()
-
-            SerialQ.Enqueue(StringBytes)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
@@ -634,9 +619,7 @@ Public Class clsCommunications
             CommandStream.Write(StringBytes, 0, StringBytes.Length)
             CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
 
-            StringBytes = CommandStream.ToArray()
-
-            SerialQ.Enqueue(StringBytes)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
@@ -652,9 +635,7 @@ Public Class clsCommunications
             CommandStream.Write(StringBytes, 0, StringBytes.Length)
             CommandStream.WriteByte(13) ' 13 (CR) indicates end of command.
 
-            StringBytes = CommandStream.ToArray()
-
-            SerialQ.Enqueue(StringBytes)
+            SerialQ.Enqueue(CommandStream.ToArray())
         Finally
             CommandStream.Close()
         End Try
