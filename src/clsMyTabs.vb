@@ -17,7 +17,6 @@ Public Class clsMyCalibrationTabs
     Public Sub show(ByVal TabName As TabNames)
         ' The first call to any method binds the control and registers every tab.
         If Not bIsTabClassInitialized Then InitializeTabsClass()
-        TabName.ToString()
         Tabs.ShowTab(TabName.ToString)
     End Sub
 
@@ -78,7 +77,6 @@ Public Class clsMyTabs
 
     Public Sub show(ByVal TabName As TabNames)
         If Not bIsTabClassInitialized Then InitializeTabsClass()
-        TabName.ToString()
         Tabs.ShowTab(TabName.ToString)
     End Sub
 

@@ -595,8 +595,8 @@ Partial Public Class frmMain
         ' red until it takes focus itself.
         For I = 0 To ConfigRecords.GetUpperBound(0)
             If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
-                If CType(ConfigRecords(I).ObjectCtrl, ComboBox).BackColor = Color.Yellow Then
-                    CType(ConfigRecords(I).ObjectCtrl, ComboBox).BackColor = Color.White
+                If ConfigRecords(I).ObjectCtrl.BackColor = Color.Yellow Then
+                    ConfigRecords(I).ObjectCtrl.BackColor = Color.White
                 End If
                 ConfigRecords(I).LabelCtrl.BackColor = Color.Transparent
             End If
@@ -607,7 +607,7 @@ Partial Public Class frmMain
         For I = 0 To ConfigRecords.GetUpperBound(0)
             If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
                 ' Records are matched to the sender by control Name, and the first match wins.
-                If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
+                If ConfigRecords(I).ObjectCtrl.Name = CurrentBox.Name Then
                     ConfigRecords(I).LabelCtrl.BackColor = Color.Yellow
                     ' If no record matches this box, DownloadSingleParam keeps the value set for
                     ' the previous box.
@@ -636,10 +636,10 @@ Partial Public Class frmMain
 
         For I As Integer = 0 To ConfigRecords.GetUpperBound(0)
             If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
-                If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
-                    MinValue = CType(ConfigRecords(I).MinLimit, Single)
-                    MaxValue = CType(ConfigRecords(I).MaxLimit, Single)
-                    Param = CType(ConfigRecords(I).DataType, String)
+                If ConfigRecords(I).ObjectCtrl.Name = CurrentBox.Name Then
+                    MinValue = ConfigRecords(I).MinLimit
+                    MaxValue = ConfigRecords(I).MaxLimit
+                    Param = ConfigRecords(I).DataType
                     Exit For
                 End If
             End If
@@ -687,7 +687,7 @@ Partial Public Class frmMain
         'This code retrieves the current box parameter type for the current textbox used by the index to locate params information in the table
         For I As Integer = 0 To ConfigRecords.GetUpperBound(0)
             If ConfigRecords(I).ObjectStyle < 3 AndAlso ConfigRecords(I).ObjectCtrl IsNot Nothing Then
-                If CType(ConfigRecords(I).ObjectCtrl, ComboBox).Name = CurrentBox.Name Then
+                If ConfigRecords(I).ObjectCtrl.Name = CurrentBox.Name Then
                     ' Assigning the upper-cased DataType to a Char keeps only its first character,
                     ' so "Float" is treated as "F" and "int" as "I".
                     Param = UCase(ConfigRecords(I).DataType)
